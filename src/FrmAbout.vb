@@ -3,7 +3,7 @@ Public Class FrmAbout
     Private Sub FrmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim versionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
 
-        LlblWelriNor.Links.Add(0, 15, "www.welrinor.com")
+        LlblWelriNor.Links.Add(0, 16, "www.welrinor.com")
         ' Shows only the major and minor file version of the executable, e.g. "Version 1.2".
         LblVersion.Text = "Version " & versionInfo.FileMajorPart & "." & versionInfo.FileMinorPart
     End Sub
