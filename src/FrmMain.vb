@@ -4,7 +4,7 @@ Imports AxSHDocVw
 Public Class FrmMain
     'Window API
     Private Declare Function GetSystemMetrics Lib "user32.dll" (ByVal Which As Integer) As Integer
-    Private Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndIntertAfter As IntPtr, ByVal X As Int32, ByVal Y As Int32, ByVal cx As Int32, ByVal cy As Int32, ByVal uFlags As Int32) As Boolean
+    Private Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Int32, ByVal Y As Int32, ByVal cx As Int32, ByVal cy As Int32, ByVal uFlags As Int32) As Boolean
     Const SM_CXSCREEN As Integer = 0 'Get Screen X Resolution
     Const SM_CYSCREEN As Integer = 1 'Get Screen Y Resolution
     Const SWP_SHOWWINDOW As Integer = &H40
