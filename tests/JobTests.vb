@@ -1,4 +1,4 @@
-'One test a job of ../shared/JOBS.md, through FrmMain as the program starts it; run under Xvfb and Mono.
+'One test a job the program offers, through FrmMain as the program starts it; run under Xvfb and Mono.
 Public Class JobTests
     Private ReadOnly IniPath As String = System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\AutoBrowse.ini"
 
